@@ -7,6 +7,7 @@ Public Class Main
     Dim oOriginalRegion As Region = Nothing
     Dim bFormDragging As Boolean = False
     Dim oPointClicked As Point
+    Dim AboutBox As New Aboutme()
 
     ''' <summary>
     ''' Each tab picture box keeps its highlighted picture in ErrorImage and its normal picture in

@@ -9,14 +9,14 @@ public partial class Close_Dialog
             // If neither option is checked, the exit branch runs.
             if (RadioButton1.Checked)
             {
-                global::TXT转MP3转换器_TXT_to_MP3_1._1.My.MyProject.Forms.min.Hide();
+                Owner.Hide();
                 Hide();
                 // The caller reads OK as minimize chosen and Cancel as exit.
                 DialogResult = global::System.Windows.Forms.DialogResult.OK;
             }
             else
             {
-                global::TXT转MP3转换器_TXT_to_MP3_1._1.My.MyProject.Forms.min.Close();
+                Owner.Close();
                 DialogResult = global::System.Windows.Forms.DialogResult.Cancel;
             }
 
