@@ -168,6 +168,14 @@ Public Class Main
     End Sub
 
     ''' <summary>
+    ''' Starts the drag: the grab point is kept in topPanel's coordinates, as MouseMove reads it.
+    ''' </summary>
+    Private Sub topPanel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles topPanel.MouseDown
+        bFormDragging = True
+        oPointClicked = e.Location
+    End Sub
+
+    ''' <summary>
     ''' Ends the drag. MouseMove stops moving the window until the flag is set again.
     ''' </summary>
     Private Sub topPanel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles topPanel.MouseUp
@@ -203,9 +211,18 @@ Public Class Main
         Close_L.BackColor = Color.Transparent
     End Sub
 
+    ''' <summary>
+    ''' Close_Dialog asks first: OK (minimise chosen) keeps the program running minimised, as the -
+    ''' label leaves it; Cancel (exit chosen, or nothing chosen) ends it.
+    ''' </summary>
     Private Sub Close_L_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Close_L.Click
-        Me.Close()
-        SplashScreen1.Close()
+        If New Close_Dialog().ShowDialog(Me) = DialogResult.OK Then
+            Me.Show()
+            Me.WindowState = FormWindowState.Minimized
+        Else
+            Me.Close()
+            SplashScreen1.Close()
+        End If
     End Sub
 
     Private Sub Min_L_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Min_L.MouseHover

@@ -14,6 +14,18 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Lets the message loop run until the condition holds or five seconds pass: the window manager
+    ''' minimises a window a moment after it is asked to.
+    ''' </summary>
+    Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = DateTime.Now.AddSeconds(5)
+        While Not condition() AndAlso DateTime.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>
     ''' Runs act on the first visible form of type T once one is open, from the message loop, so it
     ''' also reaches a modal form that blocks the caller.
     ''' </summary>
