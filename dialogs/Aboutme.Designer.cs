@@ -7,7 +7,7 @@ public sealed partial class Aboutme : global::System.Windows.Forms.Form
     [global::System.Diagnostics.DebuggerNonUserCode()]
     public Aboutme()
     {
-        Load += new global::System.EventHandler(Aboutme_Load);
+        Load += Aboutme_Load;
         lock (__ENCList)
             __ENCList.Add(new global::System.WeakReference(this));
         //此调用是 Windows 窗体设计器必需的。
@@ -143,12 +143,11 @@ public sealed partial class Aboutme : global::System.Windows.Forms.Form
         [global::System.Diagnostics.DebuggerNonUserCode()]
         set
         {
-            global::System.EventHandler obj = OKButton_Click;
             if (_OKButton is not null)
-                _OKButton.Click -= obj;
+                _OKButton.Click -= OKButton_Click;
             _OKButton = value;
             if (_OKButton is not null)
-                _OKButton.Click += obj;
+                _OKButton.Click += OKButton_Click;
         }
     }
 
@@ -285,7 +284,7 @@ public sealed partial class Aboutme : global::System.Windows.Forms.Form
         // 
         // OKButton
         // 
-        OKButton.Anchor = (System.Windows.Forms.AnchorStyles)((System.Windows.Forms.AnchorStyles.Bottom | System.Windows.Forms.AnchorStyles.Right));
+        OKButton.Anchor = System.Windows.Forms.AnchorStyles.Bottom | System.Windows.Forms.AnchorStyles.Right;
         OKButton.DialogResult = System.Windows.Forms.DialogResult.Cancel;
         OKButton.Location = new System.Drawing.Point(318, 215);
         OKButton.Name = "OKButton";

@@ -152,12 +152,11 @@ public partial class Close_Dialog : global::System.Windows.Forms.Form
         [global::System.Diagnostics.DebuggerNonUserCode()]
         set
         {
-            global::System.EventHandler obj = Button1_Click;
             if (_Button1 is not null)
-                _Button1.Click -= obj;
+                _Button1.Click -= Button1_Click;
             _Button1 = value;
             if (_Button1 is not null)
-                _Button1.Click += obj;
+                _Button1.Click += Button1_Click;
         }
     }
 
