@@ -8,8 +8,6 @@ public sealed partial class Aboutme : global::System.Windows.Forms.Form
     public Aboutme()
     {
         Load += Aboutme_Load;
-        lock (__ENCList)
-            __ENCList.Add(new global::System.WeakReference(this));
         //此调用是 Windows 窗体设计器必需的。
         InitializeComponent();
     }
@@ -322,5 +320,4 @@ public sealed partial class Aboutme : global::System.Windows.Forms.Form
     private global::System.Windows.Forms.Button _OKButton;
     private global::System.Windows.Forms.Label _LabelCopyright;
     private global::System.ComponentModel.IContainer components;
-    private static global::System.Collections.Generic.List<global::System.WeakReference> __ENCList = new global::System.Collections.Generic.List<global::System.WeakReference>();
 }

@@ -6,8 +6,6 @@ public partial class Close_Dialog : global::System.Windows.Forms.Form
     [global::System.Diagnostics.DebuggerNonUserCode()]
     public Close_Dialog()
     {
-        lock (__ENCList)
-            __ENCList.Add(new global::System.WeakReference(this));
         //此调用是 Windows 窗体设计器所必需的。
         InitializeComponent();
     }
@@ -28,7 +26,6 @@ public partial class Close_Dialog : global::System.Windows.Forms.Form
     }
 
     private global::System.ComponentModel.IContainer components;
-    private static global::System.Collections.Generic.List<global::System.WeakReference> __ENCList = new global::System.Collections.Generic.List<global::System.WeakReference>();
 
     // 注意: 以下过程是 Windows 窗体设计器所必需的
     // 可以使用 Windows 窗体设计器修改它。
