@@ -85,14 +85,14 @@ Public Class Main
         PictureBox7.Image = PictureBox7.ErrorImage
     End Sub
     ''' <summary>
-    ''' reflshAllPic resets every tab picture, so the clicked tab must be highlighted after it, not
+    ''' refreshAllPic resets every tab picture, so the clicked tab must be highlighted after it, not
     ''' before. Docking to Fill stretches the panel from its small designer position over the whole
     ''' content area.
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         hideAllPanel()
         Panel1.Show()
-        reflshAllPic()
+        refreshAllPic()
         PictureBox1.Image = PictureBox1.ErrorImage
         Panel1.Dock = DockStyle.Fill
     End Sub
@@ -100,7 +100,7 @@ Public Class Main
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         hideAllPanel()
         Panel2.Show()
-        reflshAllPic()
+        refreshAllPic()
         PictureBox2.Image = PictureBox2.ErrorImage
         Panel2.Dock = DockStyle.Fill
     End Sub
@@ -108,7 +108,7 @@ Public Class Main
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         hideAllPanel()
         Panel3.Show()
-        reflshAllPic()
+        refreshAllPic()
         PictureBox3.Image = PictureBox3.ErrorImage
         Panel3.Dock = DockStyle.Fill
     End Sub
@@ -116,7 +116,7 @@ Public Class Main
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         hideAllPanel()
         Panel4.Show()
-        reflshAllPic()
+        refreshAllPic()
         PictureBox4.Image = PictureBox4.ErrorImage
         Panel4.Dock = DockStyle.Fill
     End Sub
@@ -124,7 +124,7 @@ Public Class Main
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         hideAllPanel()
         Panel5.Show()
-        reflshAllPic()
+        refreshAllPic()
         PictureBox5.Image = PictureBox5.ErrorImage
         Panel5.Dock = DockStyle.Fill
     End Sub
@@ -132,7 +132,7 @@ Public Class Main
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
         hideAllPanel()
         Panel6.Show()
-        reflshAllPic()
+        refreshAllPic()
         PictureBox6.Image = PictureBox6.ErrorImage
         Panel6.Dock = DockStyle.Fill
     End Sub
@@ -157,7 +157,7 @@ Public Class Main
         Panel6.Hide()
         Panel7.Hide()
     End Sub
-    Private Sub reflshAllPic()
+    Private Sub refreshAllPic()
         PictureBox1.Image = PictureBox1.InitialImage
         PictureBox2.Image = PictureBox2.InitialImage
         PictureBox3.Image = PictureBox3.InitialImage
